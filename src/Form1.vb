@@ -42,8 +42,8 @@ Public Class Form1
                 ' Convert.ToString has no ULong overload with a base, so the value passes through
                 ' CLng. Values above Long.MaxValue throw, and the message goes to lblStatus.
                 txtOp1Bin.Text = object_format(Convert.ToString(CLng(valOp1), 2))
-                oper()
                 lblStatus.Text = ""
+                oper()
                 ' Regrouping the focused box runs this handler once more with text that parses to
                 ' the same value. Setting Text moves the caret to the start, so the next line puts
                 ' it back at the end.
@@ -67,9 +67,9 @@ Public Class Form1
 
                 txtOp1Dec.Text = valOp1.ToString
                 txtOp1Hex.Text = object_format(Convert.ToString(CLng(valOp1), 16))
+                lblStatus.Text = ""
                 oper()
                 txt.Text = object_format(binStr)
-                lblStatus.Text = ""
                 txt.SelectionStart = txtOp1Bin.Text.Length
             Catch ex As Exception
                 lblStatus.Text = ex.Message
@@ -87,8 +87,8 @@ Public Class Form1
                 valOp1 = CUInt(txt.Text)
                 txtOp1Hex.Text = object_format(Convert.ToString(CLng(valOp1), 16))
                 txtOp1Bin.Text = object_format(Convert.ToString(CLng(valOp1), 2))
-                oper()
                 lblStatus.Text = ""
+                oper()
             Catch ex As Exception
                 lblStatus.Text = ex.Message
             End Try
@@ -104,8 +104,8 @@ Public Class Form1
                 valOp2 = Convert.ToUInt64(hexStr, 16)
                 txtOp2Dec.Text = valOp2.ToString
                 txtOp2Bin.Text = object_format(Convert.ToString(CLng(valOp2), 2))
-                oper()
                 lblStatus.Text = ""
+                oper()
                 txt.Text = object_format(hexStr)
                 txt.SelectionStart = txtOp2Hex.Text.Length
             Catch ex As Exception
@@ -125,9 +125,9 @@ Public Class Form1
 
                 txtOp2Dec.Text = valOp2.ToString
                 txtOp2Hex.Text = object_format(Convert.ToString(CLng(valOp2), 16))
+                lblStatus.Text = ""
                 oper()
                 txt.Text = object_format(binStr)
-                lblStatus.Text = ""
                 txt.SelectionStart = txtOp2Bin.Text.Length
             Catch ex As Exception
                 lblStatus.Text = ex.Message
@@ -143,8 +143,8 @@ Public Class Form1
                 valOp2 = CUInt(txt.Text)
                 txtOp2Hex.Text = object_format(Convert.ToString(CLng(valOp2), 16))
                 txtOp2Bin.Text = object_format(Convert.ToString(CLng(valOp2), 2))
-                oper()
                 lblStatus.Text = ""
+                oper()
             Catch ex As Exception
                 lblStatus.Text = ex.Message
             End Try

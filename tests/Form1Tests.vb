@@ -100,6 +100,18 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
+    Public Sub Error_of_the_operation_stays_in_the_status_bar_when_an_operand_is_typed()
+        Using form = Shown()
+            form.cmbOper.SelectedItem = "OP_DIV"
+            Type(form.txtOp1Dec, "10")
+            Type(form.txtOp2Dec, "5")
+            Assert.Equal("2", form.txtResDec.Text)
+            Type(form.txtOp2Dec, "0")
+            Assert.Equal(New DivideByZeroException().Message, form.lblStatus.Text)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub Help_link_asks_first_and_No_leaves_the_window_as_it_was()
         Using form = Shown()
             Dim asked As String = Nothing
