@@ -18,6 +18,10 @@ Public Class Form1Tests
         box.Text = text
     End Sub
 
+    Private Shared Function Box(form As Form1, name As String) As TextBox
+        Return CType(form.Controls.Find(name, True).Single(), TextBox)
+    End Function
+
     <Fact>
     Public Sub Start_lists_the_eleven_operators_in_order()
         Using form = Shown()
@@ -26,10 +30,6 @@ Public Class Form1Tests
                          form.cmbOper.Items.Cast(Of String)())
         End Using
     End Sub
-
-    Private Shared Function Box(form As Form1, name As String) As TextBox
-        Return CType(form.Controls.Find(name, True).Single(), TextBox)
-    End Function
 
     <Theory>
     <InlineData("txtOp1")>
