@@ -279,7 +279,7 @@ Public Class Form1
             End If
 
             If selectedItem = operNames.OpSub Then
-                result = valOp1 - valOp2
+                result = CLng(valOp1) - CLng(valOp2)
                 GoTo mostrar
             End If
 

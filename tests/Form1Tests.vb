@@ -86,6 +86,7 @@ Public Class Form1Tests
     <InlineData("OP_SHR", "12", Nothing, "2", "3", "0003", "0011")>
     <InlineData("OP_ADD", "12", "10", Nothing, "22", "0016", "0001 0110")>
     <InlineData("OP_SUB", "12", "10", Nothing, "2", "0002", "0010")>
+    <InlineData("OP_SUB", "10", "12", Nothing, "-2", "FFFF FFFF FFFF FFFE", "1111 1111 1111 1111 1111 1111 1111 1111 1111 1111 1111 1111 1111 1111 1111 1110")>
     <InlineData("OP_MUL", "12", "10", Nothing, "120", "0078", "0111 1000")>
     <InlineData("OP_DIV", "12", "10", Nothing, "1", "0001", "0001")>
     <InlineData("OP_POW", "12", Nothing, "2", "144", "0090", "1001 0000")>
