@@ -204,14 +204,15 @@ Public Class Form1
     ''' <summary>
     ''' Example: "00101101" trims to "101101". That gives extra = 2 and width = 8, and the padded
     ''' text is "00101101". Spaces go in every 5 characters counting from the end, so earlier
-    ''' inserts do not shift later positions. After Trim the result is "0010 1101". Zero trims to
-    ''' empty and returns "".
+    ''' inserts do not shift later positions. After Trim the result is "0010 1101". Zero keeps one
+    ''' digit and returns "0000".
     ''' </summary>
     Private Function object_format(ByVal data As String) As String
         Dim str As String
         Dim t, extra, len, width As Integer
         str = data
         str = str.TrimStart(New Char() {"0"c})
+        If str = "" Then str = "0"
 
         extra = CInt(Math.Ceiling(str.Length / 4))
         width = 4 * extra
