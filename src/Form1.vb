@@ -33,7 +33,7 @@ Public Class Form1
         txt = sender
         If txt.Focused = True Then
             Try
-                ' This strips the group spaces that object_format inserts, so the text can be
+                ' This strips the group spaces that GroupDigits inserts, so the text can be
                 ' parsed again. Empty or invalid text throws, and valOp1 keeps its previous value.
                 Dim hexStr As String = txt.Text.Replace(" ", "")
                 valOp1 = Convert.ToUInt64(hexStr, 16)
@@ -41,13 +41,13 @@ Public Class Form1
                 txtOp1Dec.Text = valOp1.ToString
                 ' Convert.ToString has no ULong overload with a base, so the value passes through
                 ' CLng. Values above Long.MaxValue throw, and the message goes to lblStatus.
-                txtOp1Bin.Text = object_format(Convert.ToString(CLng(valOp1), 2))
+                txtOp1Bin.Text = GroupDigits(Convert.ToString(CLng(valOp1), 2))
                 lblStatus.Text = ""
                 oper()
                 ' Regrouping the focused box runs this handler once more with text that parses to
                 ' the same value. Setting Text moves the caret to the start, so the next line puts
                 ' it back at the end.
-                txt.Text = object_format(hexStr)
+                txt.Text = GroupDigits(hexStr)
                 txt.SelectionStart = txtOp1Hex.Text.Length
             Catch ex As Exception
                 lblStatus.Text = ex.Message
@@ -66,10 +66,10 @@ Public Class Form1
                 valOp1 = Convert.ToUInt64(binStr, 2)
 
                 txtOp1Dec.Text = valOp1.ToString
-                txtOp1Hex.Text = object_format(Convert.ToString(CLng(valOp1), 16))
+                txtOp1Hex.Text = GroupDigits(Convert.ToString(CLng(valOp1), 16))
                 lblStatus.Text = ""
                 oper()
-                txt.Text = object_format(binStr)
+                txt.Text = GroupDigits(binStr)
                 txt.SelectionStart = txtOp1Bin.Text.Length
             Catch ex As Exception
                 lblStatus.Text = ex.Message
@@ -85,8 +85,8 @@ Public Class Form1
                 ' CUInt limits decimal entry to the UInteger range. Larger or non-numeric text
                 ' throws.
                 valOp1 = CUInt(txt.Text)
-                txtOp1Hex.Text = object_format(Convert.ToString(CLng(valOp1), 16))
-                txtOp1Bin.Text = object_format(Convert.ToString(CLng(valOp1), 2))
+                txtOp1Hex.Text = GroupDigits(Convert.ToString(CLng(valOp1), 16))
+                txtOp1Bin.Text = GroupDigits(Convert.ToString(CLng(valOp1), 2))
                 lblStatus.Text = ""
                 oper()
             Catch ex As Exception
@@ -103,10 +103,10 @@ Public Class Form1
                 Dim hexStr As String = txt.Text.Replace(" ", "")
                 valOp2 = Convert.ToUInt64(hexStr, 16)
                 txtOp2Dec.Text = valOp2.ToString
-                txtOp2Bin.Text = object_format(Convert.ToString(CLng(valOp2), 2))
+                txtOp2Bin.Text = GroupDigits(Convert.ToString(CLng(valOp2), 2))
                 lblStatus.Text = ""
                 oper()
-                txt.Text = object_format(hexStr)
+                txt.Text = GroupDigits(hexStr)
                 txt.SelectionStart = txtOp2Hex.Text.Length
             Catch ex As Exception
                 lblStatus.Text = ex.Message
@@ -124,10 +124,10 @@ Public Class Form1
                 valOp2 = Convert.ToUInt64(binStr, 2)
 
                 txtOp2Dec.Text = valOp2.ToString
-                txtOp2Hex.Text = object_format(Convert.ToString(CLng(valOp2), 16))
+                txtOp2Hex.Text = GroupDigits(Convert.ToString(CLng(valOp2), 16))
                 lblStatus.Text = ""
                 oper()
-                txt.Text = object_format(binStr)
+                txt.Text = GroupDigits(binStr)
                 txt.SelectionStart = txtOp2Bin.Text.Length
             Catch ex As Exception
                 lblStatus.Text = ex.Message
@@ -141,8 +141,8 @@ Public Class Form1
         If txt.Focused = True Then
             Try
                 valOp2 = CUInt(txt.Text)
-                txtOp2Hex.Text = object_format(Convert.ToString(CLng(valOp2), 16))
-                txtOp2Bin.Text = object_format(Convert.ToString(CLng(valOp2), 2))
+                txtOp2Hex.Text = GroupDigits(Convert.ToString(CLng(valOp2), 16))
+                txtOp2Bin.Text = GroupDigits(Convert.ToString(CLng(valOp2), 2))
                 lblStatus.Text = ""
                 oper()
             Catch ex As Exception
@@ -187,10 +187,10 @@ Public Class Form1
         Try
             If txtParamDec.Focused = True Then
                 valParam = CUInt(txtParamDec.Text)
-                txtParamHex.Text = object_format(Convert.ToString(CLng(valParam), 16))
+                txtParamHex.Text = GroupDigits(Convert.ToString(CLng(valParam), 16))
             ElseIf txtParamHex.Focused = True Then
                 valParam = Convert.ToUInt64(txtParamHex.Text.Replace(" ", ""), 16)
-                txtParamHex.Text = object_format(Convert.ToString(CLng(valParam), 16))
+                txtParamHex.Text = GroupDigits(Convert.ToString(CLng(valParam), 16))
                 txtParamHex.SelectionStart = txtParamHex.Text.Length
                 txtParamDec.Text = valParam.ToString
             End If
@@ -207,7 +207,7 @@ Public Class Form1
     ''' inserts do not shift later positions. After Trim the result is "0010 1101". Zero keeps one
     ''' digit and returns "0000".
     ''' </summary>
-    Private Function object_format(ByVal data As String) As String
+    Private Function GroupDigits(ByVal data As String) As String
         Dim str As String
         Dim t, extra, len, width As Integer
         str = data
@@ -304,8 +304,8 @@ Public Class Form1
 
 mostrar:
             txtResDec.Text = result.ToString
-            txtResHex.Text = object_format(Convert.ToString(result, 16))
-            txtResBin.Text = object_format(Convert.ToString(result, 2))
+            txtResHex.Text = GroupDigits(Convert.ToString(result, 16))
+            txtResBin.Text = GroupDigits(Convert.ToString(result, 2))
 
             lblStatus.Text = ""
         Catch ex As Exception
