@@ -7,7 +7,7 @@ Public Class Form1
     Private operNames As OperatorNames
 
 
-    Private Sub frmCalcBases_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         operNames = New OperatorNames
 
         cmbOper.Items.Add(operNames.OpNot)
@@ -152,18 +152,18 @@ Public Class Form1
     End Sub
 
     Private Sub cmbOper_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbOper.SelectedIndexChanged
-        Dim msg As String
+        Dim selectedItem As String
 
-        msg = cmbOper.SelectedItem.ToString
+        selectedItem = cmbOper.SelectedItem.ToString
 
         ' Not uses operand 1 only. Shifts and power take the parameter instead of operand 2.
-        If msg = operNames.OpNot Then
+        If selectedItem = operNames.OpNot Then
             txtOp2Dec.Enabled = False
             txtOp2Hex.Enabled = False
             txtOp2Bin.Enabled = False
             txtParamDec.Enabled = False
             txtParamHex.Enabled = False
-        ElseIf msg = operNames.OpShl OrElse msg = operNames.OpShr OrElse msg = operNames.OpPow Then
+        ElseIf selectedItem = operNames.OpShl OrElse selectedItem = operNames.OpShr OrElse selectedItem = operNames.OpPow Then
             txtOp2Dec.Enabled = False
             txtOp2Hex.Enabled = False
             txtOp2Bin.Enabled = False
