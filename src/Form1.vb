@@ -1,5 +1,4 @@
 Public Class Form1
-    Private auxCount As Integer
     Private valOp1 As ULong
     Private valOp2 As ULong
     Private valParam As ULong
@@ -210,8 +209,7 @@ Public Class Form1
     Private Function GroupDigits(ByVal data As String) As String
         Dim str As String
         Dim t, extra, len, width As Integer
-        str = data
-        str = str.TrimStart(New Char() {"0"c})
+        str = data.TrimStart(New Char() {"0"c})
         If str = "" Then str = "0"
 
         extra = CInt(Math.Ceiling(str.Length / 4))
