@@ -327,16 +327,16 @@ mostrar:
     ''' distinct.
     ''' </summary>
     Private Class OperatorNames
-        Public ReadOnly OpNot As Object = "OP_NOT"
-        Public ReadOnly OpAnd As Object = "OP_AND"
-        Public ReadOnly OpOr As Object = "OP_OR"
-        Public ReadOnly OpXor As Object = "OP_XOR"
-        Public ReadOnly OpShl As Object = "OP_SHL"
-        Public ReadOnly OpShr As Object = "OP_SHR"
-        Public ReadOnly OpAdd As Object = "OP_ADD"
-        Public ReadOnly OpSub As Object = "OP_SUB"
-        Public ReadOnly OpMul As Object = "OP_MUL"
-        Public ReadOnly OpDiv As Object = "OP_DIV"
-        Public ReadOnly OpPow As Object = "OP_POW"
+        Public ReadOnly OpNot As String = "OP_NOT"
+        Public ReadOnly OpAnd As String = "OP_AND"
+        Public ReadOnly OpOr As String = "OP_OR"
+        Public ReadOnly OpXor As String = "OP_XOR"
+        Public ReadOnly OpShl As String = "OP_SHL"
+        Public ReadOnly OpShr As String = "OP_SHR"
+        Public ReadOnly OpAdd As String = "OP_ADD"
+        Public ReadOnly OpSub As String = "OP_SUB"
+        Public ReadOnly OpMul As String = "OP_MUL"
+        Public ReadOnly OpDiv As String = "OP_DIV"
+        Public ReadOnly OpPow As String = "OP_POW"
     End Class
 End Class
